@@ -290,6 +290,7 @@ Public Class Form1Tests
             window = Windows().Except(before).FirstOrDefault()
         End While
         Threading.Thread.Sleep(1000)
+        IO.File.Delete("wrscon.txt")
         Diagnostics.Process.Start("xdotool", "mousemove --window " & window & " " & offset.X & " " & offset.Y & " click 1").WaitForExit()
         Dim ended = program.WaitForExit(10000)
         If Not ended Then program.Kill()
