@@ -2490,14 +2490,14 @@ L0:
             ' fl is the number of whole copies that fit inside the 22-character window. It is 0
             ' whenever one copy is longer than 22 characters.
             Dim fl As Integer = Int(disk / lennam(acstat))
-            ' The new position holds the same text as the last one shown, so the scroll looks
+            ' The new position holds the same text as the one it replaces, so the scroll looks
             ' continuous. For example, " -- WGN 720 AM - Illinois" has L = 25 and a total length
-            ' of 129. The jump fires when posun reaches 108 and gives 0*25 + 25 - 22 + 4 = 7, and
-            ' position 7 shows the same 22 characters as position 107. For a short copy such as "
+            ' of 129. The jump fires when posun reaches 108 and gives 0*25 + 25 - 22 + 5 = 8, and
+            ' position 8 shows the same 22 characters as position 108. For a short copy such as "
             ' -- KSKA - Alaska" (L = 17, total 106), fl = 1, the jump fires at 85 and the target
-            ' is 16, which matches 84. This depends on lennam(acstat) being the length of exactly
+            ' is 17, which matches 85. This depends on lennam(acstat) being the length of exactly
             ' one copy.
-            posun = fl * lennam(acstat) + lennam(acstat) - disk + 4
+            posun = fl * lennam(acstat) + lennam(acstat) - disk + 5
         End If
     End Sub
 End Class

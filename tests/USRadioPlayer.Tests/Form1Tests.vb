@@ -250,20 +250,15 @@ Public Class Form1Tests
     Public Sub ScrollWrapsWithoutAJump()
         For Each station In {1, 305}
             Start(Settings(station, 50))
+            Tick()
             Dim before = Shown("Label1").Text
-            Dim repeats = 0
             For i = 1 To 200
                 Tick()
                 Dim now = Shown("Label1").Text
                 Assert.Equal(22, now.Length)
-                If now = before Then
-                    repeats += 1
-                Else
-                    Assert.Equal(before.Substring(1), now.Substring(0, 21))
-                End If
+                Assert.Equal(before.Substring(1), now.Substring(0, 21))
                 before = now
             Next
-            Assert.InRange(repeats, 2, 4)
         Next
     End Sub
 
