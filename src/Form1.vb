@@ -83,11 +83,11 @@ Public Class Form1
         ' Captured before Timer1 starts replacing Me.Text while the window is minimized. It is the
         ' text put back when the window is restored.
         namap = Me.Text     ' pobranie nazwy Aplikacji
-        ' An error anywhere between here and L0, such as no write access or an unreadable file,
-        ' skips the rest of the file block. Presets, acstat or rvol already read before the error
-        ' keep their values, and the rest keep their defaults. The handler stays in effect for the
-        ' rest of this Sub.
-        On Error GoTo L0
+        ' An error anywhere between here and StationTable, such as no write access or an unreadable
+        ' file, skips the rest of the file block. Presets, acstat or rvol already read before the
+        ' error keep their values, and the rest keep their defaults. The handler stays in effect for
+        ' the rest of this Sub.
+        On Error GoTo StationTable
         ' FileExists returns False, which compares equal to 0, so this branch handles a missing
         ' file.
         If My.Computer.FileSystem.FileExists("wrscon.txt") = 0 Then ' przy pierwszym uruchomieniu
@@ -103,23 +103,22 @@ Public Class Form1
             End Using
         Else          ' zczytywanie nastroj. ze wzielonego pliku
             ' Read order must match the write order used by every save.
-            Using Reader As New System.IO.StreamReader("wrscon.txt")
+            Using reader As New System.IO.StreamReader("wrscon.txt")
                 For I = 1 To 11
                     ' Val gives 0 for a line with no leading number, and 0 counts as an empty
                     ' preset.
-                    medex(I) = Val(Reader.ReadLine)
+                    medex(I) = Val(reader.ReadLine)
                 Next I
                 ' No range check here. A value outside 1 to pocstat is replaced by a random
                 ' station after the names are decorated.
-                acstat = Val(Reader.ReadLine)
+                acstat = Val(reader.ReadLine)
                 ' No range check. rvol sets both the player volume and the volume bar width at the
                 ' end of this Sub.
-                rvol = Val(Reader.ReadLine)
+                rvol = Val(reader.ReadLine)
             End Using
         End If
 ' Both the normal path and a file error continue here, so the station table is always built.
-L0:
-10:
+StationTable:
         '------------------------ ADRESY URL
         staturl(1) = "http://wbjc-sc.streamguys.org:80/"
         ' Index n in staturl, namstat and stateName describes the same station, so an entry added
