@@ -6,7 +6,7 @@ Option Compare Text
 Public Class Form1
     Dim Station As String                        ' glowna zmienna nazwy strumienia
     ''' <summary>
-    ''' Only indexes 1 to pocstat are used; index 0 is never filled.
+    ''' Only indexes 1 to stationCount are used; index 0 is never filled.
     ''' </summary>
     Dim staturl(1000) As String                 ' tablica adresow URL
     ''' <summary>
@@ -24,25 +24,25 @@ Public Class Form1
     ''' <summary>
     ''' Must not exceed 1000, the upper bound of the station arrays.
     ''' </summary>
-    Dim pocstat As Integer                      ' liczba stacji
+    Dim stationCount As Integer                 ' liczba stacji
     ''' <summary>
-    ''' 1-based index into the station arrays. The step buttons keep it within 1 to pocstat,
+    ''' 1-based index into the station arrays. The step buttons keep it within 1 to stationCount,
     ''' wrapping at both ends.
     ''' </summary>
     Dim acstat As Integer                       ' numer aktyw. stacji
     ''' <summary>
     ''' Counts presses of the step and volume buttons. The file is written on every fifth press.
     ''' </summary>
-    Dim mem As Integer                          ' liczniki przegrywania danych do pliku                      
+    Dim pressCount As Integer                   ' liczniki przegrywania danych do pliku                      
     ''' <summary>
     ''' 1 while the next preset button stores the current station instead of tuning. PictureBox3
     ''' shows when it is on.
     ''' </summary>
-    Dim inz As Integer                          ' tryb ustawiania skrotow (zapamietywania)
+    Dim storeMode As Integer                    ' tryb ustawiania skrotow (zapamietywania)
     ''' <summary>
     ''' Only slots 1 to 11 are used. 0 means the slot is empty.
     ''' </summary>
-    Dim medex(50) As Integer                    ' tabela skrotow
+    Dim presets(50) As Integer                  ' tabela skrotow
     ''' <summary>
     ''' Read from the file in Form1_Load and applied once to the player there.
     ''' </summary>
@@ -54,8 +54,8 @@ Public Class Form1
     ''' <summary>
     ''' 1-based start of the 22-character window passed to Mid.
     ''' </summary>
-    Dim posun As Integer                        ' ile sie przesuwa w lewo
-    Dim disk As Integer
+    Dim scrollStart As Integer                  ' ile sie przesuwa w lewo
+    Dim scrollWidth As Integer
     ''' <summary>
     ''' Window title restored whenever the form is not minimized.
     ''' </summary>
@@ -69,15 +69,15 @@ Public Class Form1
         ' Must equal the highest index filled in staturl, namstat and stateName. Those arrays end
         ' at index 1000, so the list cannot grow past 1000 without enlarging them. The preset
         ' range check and the station bar also use this value.
-        pocstat = 609       '------- LICZBA STACJI
+        stationCount = 609  '------- LICZBA STACJI
         ' Fallback station when there is no file. It is overwritten by the saved value otherwise.
         acstat = 1          ' stacja bazowa
         rvol = 50           ' poczatkow. ustaw. Volume
-        inz = 0             ' tryb ustaw skrotow na wylaczony
-        mem = 0             ' licznik przegrywania danych do pliku
-        posun = 1           ' przesuw na lewo
+        storeMode = 0       ' tryb ustaw skrotow na wylaczony
+        pressCount = 0      ' licznik przegrywania danych do pliku
+        scrollStart = 1     ' przesuw na lewo
         ' Width of the scrolling window in characters. Label1 has a fixed size, 300 by 33 px.
-        disk = 22           ' do wyswietlania maksymalna liczba liter w jednej linii
+        scrollWidth = 22    ' do wyswietlania maksymalna liczba liter w jednej linii
         ' Seeds Rnd from the clock, so the random fallback station differs from run to run.
         Randomize()         ' do losowania stacji przy czyszczeniu 
         ' Captured before Timer1 starts replacing Me.Text while the window is minimized. It is the
@@ -107,9 +107,9 @@ Public Class Form1
                 For I = 1 To 11
                     ' Val gives 0 for a line with no leading number, and 0 counts as an empty
                     ' preset.
-                    medex(I) = Val(reader.ReadLine)
+                    presets(I) = Val(reader.ReadLine)
                 Next I
-                ' No range check here. A value outside 1 to pocstat is replaced by a random
+                ' No range check here. A value outside 1 to stationCount is replaced by a random
                 ' station after the names are decorated.
                 acstat = Val(reader.ReadLine)
                 ' No range check. rvol sets both the player volume and the volume bar width at the
@@ -122,10 +122,10 @@ StationTable:
         '------------------------ ADRESY URL
         staturl(1) = "http://wbjc-sc.streamguys.org:80/"
         ' Index n in staturl, namstat and stateName describes the same station, so an entry added
-        ' or removed must move in all three lists, and pocstat must change with it. Presets and
-        ' the last station are saved as these indexes, so reordering the list changes what saved
-        ' presets play. Entries may be direct streams or playlist files; both go straight into the
-        ' player's URL.
+        ' or removed must move in all three lists, and stationCount must change with it. Presets
+        ' and the last station are saved as these indexes, so reordering the list changes what
+        ' saved presets play. Entries may be direct streams or playlist files; both go straight into
+        ' the player's URL.
         staturl(2) = "http://sc1.abacast.com:8290/"
         staturl(3) = "http://2733.live.streamtheworld.com:443/KCCNFM_SC"
         staturl(4) = "http://kcck1.kirkwood.edu:8000/"
@@ -1961,7 +1961,7 @@ StationTable:
 
         ' dodanie nazwy stanu, formatowanie itd.
 
-        For I = 1 To pocstat
+        For I = 1 To stationCount
             ' Example: "WGN 720 AM" in Illinois becomes " -- WGN 720 AM - Illinois", 25
             ' characters.
             namstat(I) = " -- " & namstat(I) & " - " & stateName(I)
@@ -1984,51 +1984,52 @@ StationTable:
         Next I
         ' Covers a saved station of 0 or one beyond the list, for example from an unreadable line.
         ' Index 0 and indexes past 609 hold no URL or name.
-        If acstat > pocstat Or acstat < 1 Then
+        If acstat > stationCount Or acstat < 1 Then
             ' Rnd returns values from 0 up to but not including 1, so this picks a station from 1
-            ' to pocstat.
-            acstat = Int(Rnd() * pocstat) + 1
-            If acstat > pocstat Then acstat = pocstat
+            ' to stationCount.
+            acstat = Int(Rnd() * stationCount) + 1
+            If acstat > stationCount Then acstat = stationCount
 
         End If
         '----------
-        Label1.Text = Mid(namstat(acstat), posun, disk)
+        Label1.Text = Mid(namstat(acstat), scrollStart, scrollWidth)
         ' The station bar grows from 1 px at station 1 to 170 px at station 609, the designer
         ' width of PictureBox2. Example: station 305 gives 1 + Int(169 * 305 / 609) = 1 + 84 = 85.
-        PictureBox2.Width = 1 + Int(169 * acstat / pocstat)          ' 169 to szerokosc bar stacji
+        PictureBox2.Width = 1 + Int(169 * acstat / stationCount)     ' 169 to szerokosc bar stacji
         ' The bar is 0.6 px per volume step, so 100 gives 60 px, the designer width of
         ' PictureBox1, and 50 gives 30.
         PictureBox1.Width = Int(rvol * 0.6)                         ' wielkosc głosnosci
-        ' acstat is already within 1 to pocstat here. Assigning URL is what switches the stream.
+        ' acstat is already within 1 to stationCount here. Assigning URL is what switches the
+        ' stream.
         AxWindowsMediaPlayer1.URL = staturl(acstat)                   ' adres wstepny stacji
         ' rvol is used only in this Sub. Later volume changes go straight to the player, and the
         ' file takes its value from the player.
         AxWindowsMediaPlayer1.settings.volume = rvol                  ' volume standardowe
     End Sub
     ''' <summary>
-    ''' Next station, wrapping from pocstat back to 1. It also cancels store mode.
+    ''' Next station, wrapping from stationCount back to 1. It also cancels store mode.
     ''' </summary>
     Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
         ' Stepping ends store mode, so the station must be chosen before Button12 is pressed.
-        If inz = 1 Then
-            inz = 0
+        If storeMode = 1 Then
+            storeMode = 0
             PictureBox3.Visible = 0
         End If
         acstat = acstat + 1
         ' 609 wraps to 1.
-        If acstat > pocstat Then acstat = 1
+        If acstat > stationCount Then acstat = 1
         ' One counter shared by both station-step buttons and both volume buttons: the fifth press
         ' of any of them writes the file and restarts the count.
-        mem = mem + 1
-        If mem >= 5 Then
-            mem = 0
+        pressCount = pressCount + 1
+        If pressCount >= 5 Then
+            pressCount = 0
             ' File layout, 13 lines: presets 1 to 11 (station index, 0 = empty), then the active
             ' station, then the player's current volume. StreamWriter overwrites the whole file.
             ' The bare name resolves against the current working directory, not the program
             ' folder. Form1_Load reads the lines back in this order.
             Using writer As New System.IO.StreamWriter("wrscon.txt")
                 For I = 1 To 11
-                    writer.WriteLine(medex(I))
+                    writer.WriteLine(presets(I))
                 Next I
                 writer.WriteLine(acstat)
                 writer.WriteLine(Me.AxWindowsMediaPlayer1.settings.volume)      ' volume
@@ -2036,55 +2037,55 @@ StationTable:
         End If
         ' Restarts the scroll at the first character, because the old position means nothing for a
         ' different name.
-        posun = 1
-        Label1.Text = Mid(namstat(acstat), posun, disk)
+        scrollStart = 1
+        Label1.Text = Mid(namstat(acstat), scrollStart, scrollWidth)
         ' Same scaling as in Form1_Load: 1 px at station 1, 170 px at station 609.
-        PictureBox2.Width = 1 + Int(169 * acstat / pocstat)
+        PictureBox2.Width = 1 + Int(169 * acstat / stationCount)
         AxWindowsMediaPlayer1.URL = staturl(acstat)
     End Sub
     ''' <summary>
-    ''' Previous station, wrapping from 1 to pocstat. It also cancels store mode.
+    ''' Previous station, wrapping from 1 to stationCount. It also cancels store mode.
     ''' </summary>
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
-        If inz = 1 Then
-            inz = 0
+        If storeMode = 1 Then
+            storeMode = 0
             PictureBox3.Visible = 0
         End If
         acstat = acstat - 1
         ' Below 1 wraps to the last station.
-        If acstat < 1 Then acstat = pocstat
-        mem = mem + 1
-        If mem >= 5 Then
-            mem = 0
+        If acstat < 1 Then acstat = stationCount
+        pressCount = pressCount + 1
+        If pressCount >= 5 Then
+            pressCount = 0
             Using writer As New System.IO.StreamWriter("wrscon.txt")
                 For I = 1 To 11
-                    writer.WriteLine(medex(I))
+                    writer.WriteLine(presets(I))
                 Next I
                 writer.WriteLine(acstat)
                 writer.WriteLine(Me.AxWindowsMediaPlayer1.settings.volume)      ' volume
             End Using
         End If
-        posun = 1
-        Label1.Text = Mid(namstat(acstat), posun, disk)
-        PictureBox2.Width = 1 + Int(169 * acstat / pocstat)
+        scrollStart = 1
+        Label1.Text = Mid(namstat(acstat), scrollStart, scrollWidth)
+        PictureBox2.Width = 1 + Int(169 * acstat / stationCount)
         AxWindowsMediaPlayer1.URL = staturl(acstat)
     End Sub
     ''' <summary>
     ''' Volume up by 5 per press. It also cancels store mode.
     ''' </summary>
     Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
-        If inz = 1 Then
-            inz = 0
+        If storeMode = 1 Then
+            storeMode = 0
             PictureBox3.Visible = 0
         End If
-        mem = mem + 1
-        If mem >= 5 Then
-            mem = 0
+        pressCount = pressCount + 1
+        If pressCount >= 5 Then
+            pressCount = 0
             ' The file is written before the change below, so the saved volume is the one from
             ' before this press. The exit and close saves record the final value.
             Using writer As New System.IO.StreamWriter("wrscon.txt")
                 For I = 1 To 11
-                    writer.WriteLine(medex(I))
+                    writer.WriteLine(presets(I))
                 Next I
                 writer.WriteLine(acstat)
                 writer.WriteLine(Me.AxWindowsMediaPlayer1.settings.volume)      ' volume
@@ -2099,16 +2100,16 @@ StationTable:
     ''' Volume down by 5 per press. It also cancels store mode.
     ''' </summary>
     Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
-        If inz = 1 Then
-            inz = 0
+        If storeMode = 1 Then
+            storeMode = 0
             PictureBox3.Visible = 0
         End If
-        mem = mem + 1
-        If mem >= 5 Then
-            mem = 0
+        pressCount = pressCount + 1
+        If pressCount >= 5 Then
+            pressCount = 0
             Using writer As New System.IO.StreamWriter("wrscon.txt")
                 For I = 1 To 11
-                    writer.WriteLine(medex(I))
+                    writer.WriteLine(presets(I))
                 Next I
                 writer.WriteLine(acstat)
                 writer.WriteLine(Me.AxWindowsMediaPlayer1.settings.volume)      ' volume
@@ -2123,29 +2124,30 @@ StationTable:
     ''' to the stored station. Either way the file is rewritten.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        If inz = 1 Then
+        If storeMode = 1 Then
             ' Stores the current station's index in slot 1, and store mode ends after this one
             ' slot. Storing another slot needs Button12 again.
-            medex(1) = acstat
-            inz = 0
+            presets(1) = acstat
+            storeMode = 0
             PictureBox3.Visible = 0
 
         Else
-            ' Tunes only when the slot holds 1 to pocstat. An empty slot (0, or a line Val could
-            ' not read) does nothing. So does an index left above pocstat after the list shrinks.
-            If medex(1) >= 1 And medex(1) <= pocstat Then
-                acstat = medex(1)
-                posun = 1
-                Label1.Text = Mid(namstat(acstat), posun, disk)
-                PictureBox2.Width = 1 + Int(169 * acstat / pocstat)
+            ' Tunes only when the slot holds 1 to stationCount. An empty slot (0, or a line Val
+            ' could not read) does nothing. So does an index left above stationCount after the list
+            ' shrinks.
+            If presets(1) >= 1 And presets(1) <= stationCount Then
+                acstat = presets(1)
+                scrollStart = 1
+                Label1.Text = Mid(namstat(acstat), scrollStart, scrollWidth)
+                PictureBox2.Width = 1 + Int(169 * acstat / stationCount)
                 AxWindowsMediaPlayer1.URL = staturl(acstat)
             End If
         End If
         ' The file is written on every preset press, in either mode, so a newly stored preset is
-        ' kept even if the program never closes normally. The mem counter is not involved.
+        ' kept even if the program never closes normally. The press counter is not involved.
         Using writer As New System.IO.StreamWriter("wrscon.txt")
             For I = 1 To 11
-                writer.WriteLine(medex(I))
+                writer.WriteLine(presets(I))
             Next I
             writer.WriteLine(acstat)
             writer.WriteLine(Me.AxWindowsMediaPlayer1.settings.volume)      ' volume
@@ -2156,22 +2158,22 @@ StationTable:
     ''' Preset slot 2, with the same rules as Button1_Click.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        If inz = 1 Then
-            medex(2) = acstat
-            inz = 0
+        If storeMode = 1 Then
+            presets(2) = acstat
+            storeMode = 0
             PictureBox3.Visible = 0
         Else
-            If medex(2) >= 1 And medex(2) <= pocstat Then
-                acstat = medex(2)
-                posun = 1
-                Label1.Text = Mid(namstat(acstat), posun, disk)
-                PictureBox2.Width = 1 + Int(169 * acstat / pocstat)
+            If presets(2) >= 1 And presets(2) <= stationCount Then
+                acstat = presets(2)
+                scrollStart = 1
+                Label1.Text = Mid(namstat(acstat), scrollStart, scrollWidth)
+                PictureBox2.Width = 1 + Int(169 * acstat / stationCount)
                 AxWindowsMediaPlayer1.URL = staturl(acstat)
             End If
         End If
         Using writer As New System.IO.StreamWriter("wrscon.txt")
             For I = 1 To 11
-                writer.WriteLine(medex(I))
+                writer.WriteLine(presets(I))
             Next I
             writer.WriteLine(acstat)
             writer.WriteLine(Me.AxWindowsMediaPlayer1.settings.volume)      ' volume
@@ -2182,22 +2184,22 @@ StationTable:
     ''' Preset slot 3, with the same rules as Button1_Click.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        If inz = 1 Then
-            medex(3) = acstat
-            inz = 0
+        If storeMode = 1 Then
+            presets(3) = acstat
+            storeMode = 0
             PictureBox3.Visible = 0
         Else
-            If medex(3) >= 1 And medex(3) <= pocstat Then
-                acstat = medex(3)
-                posun = 1
-                Label1.Text = Mid(namstat(acstat), posun, disk)
-                PictureBox2.Width = 1 + Int(169 * acstat / pocstat)
+            If presets(3) >= 1 And presets(3) <= stationCount Then
+                acstat = presets(3)
+                scrollStart = 1
+                Label1.Text = Mid(namstat(acstat), scrollStart, scrollWidth)
+                PictureBox2.Width = 1 + Int(169 * acstat / stationCount)
                 AxWindowsMediaPlayer1.URL = staturl(acstat)
             End If
         End If
         Using writer As New System.IO.StreamWriter("wrscon.txt")
             For I = 1 To 11
-                writer.WriteLine(medex(I))
+                writer.WriteLine(presets(I))
             Next I
             writer.WriteLine(acstat)
             writer.WriteLine(Me.AxWindowsMediaPlayer1.settings.volume)      ' volume
@@ -2208,22 +2210,22 @@ StationTable:
     ''' Preset slot 4, with the same rules as Button1_Click.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        If inz = 1 Then
-            medex(4) = acstat
-            inz = 0
+        If storeMode = 1 Then
+            presets(4) = acstat
+            storeMode = 0
             PictureBox3.Visible = 0
         Else
-            If medex(4) >= 1 And medex(4) <= pocstat Then
-                acstat = medex(4)
-                posun = 1
-                Label1.Text = Mid(namstat(acstat), posun, disk)
-                PictureBox2.Width = 1 + Int(169 * acstat / pocstat)
+            If presets(4) >= 1 And presets(4) <= stationCount Then
+                acstat = presets(4)
+                scrollStart = 1
+                Label1.Text = Mid(namstat(acstat), scrollStart, scrollWidth)
+                PictureBox2.Width = 1 + Int(169 * acstat / stationCount)
                 AxWindowsMediaPlayer1.URL = staturl(acstat)
             End If
         End If
         Using writer As New System.IO.StreamWriter("wrscon.txt")
             For I = 1 To 11
-                writer.WriteLine(medex(I))
+                writer.WriteLine(presets(I))
             Next I
             writer.WriteLine(acstat)
             writer.WriteLine(Me.AxWindowsMediaPlayer1.settings.volume)      ' volume
@@ -2234,22 +2236,22 @@ StationTable:
     ''' Preset slot 5, with the same rules as Button1_Click.
     ''' </summary>
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        If inz = 1 Then
-            medex(5) = acstat
-            inz = 0
+        If storeMode = 1 Then
+            presets(5) = acstat
+            storeMode = 0
             PictureBox3.Visible = 0
         Else
-            If medex(5) >= 1 And medex(5) <= pocstat Then
-                acstat = medex(5)
-                posun = 1
-                Label1.Text = Mid(namstat(acstat), posun, disk)
-                PictureBox2.Width = 1 + Int(169 * acstat / pocstat)
+            If presets(5) >= 1 And presets(5) <= stationCount Then
+                acstat = presets(5)
+                scrollStart = 1
+                Label1.Text = Mid(namstat(acstat), scrollStart, scrollWidth)
+                PictureBox2.Width = 1 + Int(169 * acstat / stationCount)
                 AxWindowsMediaPlayer1.URL = staturl(acstat)
             End If
         End If
         Using writer As New System.IO.StreamWriter("wrscon.txt")
             For I = 1 To 11
-                writer.WriteLine(medex(I))
+                writer.WriteLine(presets(I))
             Next I
             writer.WriteLine(acstat)
             writer.WriteLine(Me.AxWindowsMediaPlayer1.settings.volume)      ' volume
@@ -2260,22 +2262,22 @@ StationTable:
     ''' Preset slot 6, with the same rules as Button1_Click.
     ''' </summary>
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        If inz = 1 Then
-            medex(6) = acstat
-            inz = 0
+        If storeMode = 1 Then
+            presets(6) = acstat
+            storeMode = 0
             PictureBox3.Visible = 0
         Else
-            If medex(6) >= 1 And medex(6) <= pocstat Then
-                acstat = medex(6)
-                posun = 1
-                Label1.Text = Mid(namstat(acstat), posun, disk)
-                PictureBox2.Width = 1 + Int(169 * acstat / pocstat)
+            If presets(6) >= 1 And presets(6) <= stationCount Then
+                acstat = presets(6)
+                scrollStart = 1
+                Label1.Text = Mid(namstat(acstat), scrollStart, scrollWidth)
+                PictureBox2.Width = 1 + Int(169 * acstat / stationCount)
                 AxWindowsMediaPlayer1.URL = staturl(acstat)
             End If
         End If
         Using writer As New System.IO.StreamWriter("wrscon.txt")
             For I = 1 To 11
-                writer.WriteLine(medex(I))
+                writer.WriteLine(presets(I))
             Next I
             writer.WriteLine(acstat)
             writer.WriteLine(Me.AxWindowsMediaPlayer1.settings.volume)      ' volume
@@ -2286,22 +2288,22 @@ StationTable:
     ''' Preset slot 7, with the same rules as Button1_Click.
     ''' </summary>
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-        If inz = 1 Then
-            medex(7) = acstat
-            inz = 0
+        If storeMode = 1 Then
+            presets(7) = acstat
+            storeMode = 0
             PictureBox3.Visible = 0
         Else
-            If medex(7) >= 1 And medex(7) <= pocstat Then
-                acstat = medex(7)
-                posun = 1
-                Label1.Text = Mid(namstat(acstat), posun, disk)
-                PictureBox2.Width = 1 + Int(169 * acstat / pocstat)
+            If presets(7) >= 1 And presets(7) <= stationCount Then
+                acstat = presets(7)
+                scrollStart = 1
+                Label1.Text = Mid(namstat(acstat), scrollStart, scrollWidth)
+                PictureBox2.Width = 1 + Int(169 * acstat / stationCount)
                 AxWindowsMediaPlayer1.URL = staturl(acstat)
             End If
         End If
         Using writer As New System.IO.StreamWriter("wrscon.txt")
             For I = 1 To 11
-                writer.WriteLine(medex(I))
+                writer.WriteLine(presets(I))
             Next I
             writer.WriteLine(acstat)
             writer.WriteLine(Me.AxWindowsMediaPlayer1.settings.volume)      ' volume
@@ -2312,22 +2314,22 @@ StationTable:
     ''' Preset slot 8, with the same rules as Button1_Click.
     ''' </summary>
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
-        If inz = 1 Then
-            medex(8) = acstat
-            inz = 0
+        If storeMode = 1 Then
+            presets(8) = acstat
+            storeMode = 0
             PictureBox3.Visible = 0
         Else
-            If medex(8) >= 1 And medex(8) <= pocstat Then
-                acstat = medex(8)
-                posun = 1
-                Label1.Text = Mid(namstat(acstat), posun, disk)
-                PictureBox2.Width = 1 + Int(169 * acstat / pocstat)
+            If presets(8) >= 1 And presets(8) <= stationCount Then
+                acstat = presets(8)
+                scrollStart = 1
+                Label1.Text = Mid(namstat(acstat), scrollStart, scrollWidth)
+                PictureBox2.Width = 1 + Int(169 * acstat / stationCount)
                 AxWindowsMediaPlayer1.URL = staturl(acstat)
             End If
         End If
         Using writer As New System.IO.StreamWriter("wrscon.txt")
             For I = 1 To 11
-                writer.WriteLine(medex(I))
+                writer.WriteLine(presets(I))
             Next I
             writer.WriteLine(acstat)
             writer.WriteLine(Me.AxWindowsMediaPlayer1.settings.volume)      ' volume
@@ -2338,22 +2340,22 @@ StationTable:
     ''' Preset slot 9, with the same rules as Button1_Click.
     ''' </summary>
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
-        If inz = 1 Then
-            medex(9) = acstat
-            inz = 0
+        If storeMode = 1 Then
+            presets(9) = acstat
+            storeMode = 0
             PictureBox3.Visible = 0
         Else
-            If medex(9) >= 1 And medex(9) <= pocstat Then
-                acstat = medex(9)
-                posun = 1
-                Label1.Text = Mid(namstat(acstat), posun, disk)
-                PictureBox2.Width = 1 + Int(169 * acstat / pocstat)
+            If presets(9) >= 1 And presets(9) <= stationCount Then
+                acstat = presets(9)
+                scrollStart = 1
+                Label1.Text = Mid(namstat(acstat), scrollStart, scrollWidth)
+                PictureBox2.Width = 1 + Int(169 * acstat / stationCount)
                 AxWindowsMediaPlayer1.URL = staturl(acstat)
             End If
         End If
         Using writer As New System.IO.StreamWriter("wrscon.txt")
             For I = 1 To 11
-                writer.WriteLine(medex(I))
+                writer.WriteLine(presets(I))
             Next I
             writer.WriteLine(acstat)
             writer.WriteLine(Me.AxWindowsMediaPlayer1.settings.volume)      ' volume
@@ -2365,22 +2367,22 @@ StationTable:
     ''' Preset slot 10, with the same rules as Button1_Click.
     ''' </summary>
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
-        If inz = 1 Then
-            medex(10) = acstat
-            inz = 0
+        If storeMode = 1 Then
+            presets(10) = acstat
+            storeMode = 0
             PictureBox3.Visible = 0
         Else
-            If medex(10) >= 1 And medex(10) <= pocstat Then
-                acstat = medex(10)
-                posun = 1
-                Label1.Text = Mid(namstat(acstat), posun, disk)
-                PictureBox2.Width = 1 + Int(169 * acstat / pocstat)
+            If presets(10) >= 1 And presets(10) <= stationCount Then
+                acstat = presets(10)
+                scrollStart = 1
+                Label1.Text = Mid(namstat(acstat), scrollStart, scrollWidth)
+                PictureBox2.Width = 1 + Int(169 * acstat / stationCount)
                 AxWindowsMediaPlayer1.URL = staturl(acstat)
             End If
         End If
         Using writer As New System.IO.StreamWriter("wrscon.txt")
             For I = 1 To 11
-                writer.WriteLine(medex(I))
+                writer.WriteLine(presets(I))
             Next I
             writer.WriteLine(acstat)
             writer.WriteLine(Me.AxWindowsMediaPlayer1.settings.volume)      ' volume
@@ -2391,23 +2393,23 @@ StationTable:
     ''' Preset slot 11, with the same rules as Button1_Click.
     ''' </summary>
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
-        If inz = 1 Then
-            medex(11) = acstat
-            inz = 0
+        If storeMode = 1 Then
+            presets(11) = acstat
+            storeMode = 0
             PictureBox3.Visible = 0
         Else
-            If medex(11) >= 1 And medex(11) <= pocstat Then
-                acstat = medex(11)
-                posun = 1
-                Label1.Text = Mid(namstat(acstat), posun, disk)
-                PictureBox2.Width = 1 + Int(169 * acstat / pocstat)
+            If presets(11) >= 1 And presets(11) <= stationCount Then
+                acstat = presets(11)
+                scrollStart = 1
+                Label1.Text = Mid(namstat(acstat), scrollStart, scrollWidth)
+                PictureBox2.Width = 1 + Int(169 * acstat / stationCount)
                 AxWindowsMediaPlayer1.URL = staturl(acstat)
             End If
 
         End If
         Using writer As New System.IO.StreamWriter("wrscon.txt")
             For I = 1 To 11
-                writer.WriteLine(medex(I))
+                writer.WriteLine(presets(I))
             Next I
             writer.WriteLine(acstat)
             writer.WriteLine(Me.AxWindowsMediaPlayer1.settings.volume)      ' volume
@@ -2415,14 +2417,14 @@ StationTable:
         PictureBox1.Focus()
     End Sub
     ''' <summary>
-    ''' Toggles store mode. PictureBox3 follows inz; 1 and 0 convert to True and False.
+    ''' Toggles store mode. PictureBox3 follows storeMode; 1 and 0 convert to True and False.
     ''' </summary>
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
-        If inz = 0 Then
-            inz = 1
+        If storeMode = 0 Then
+            storeMode = 1
             PictureBox3.Visible = 1
         Else
-            inz = 0
+            storeMode = 0
             PictureBox3.Visible = 0
         End If
     End Sub
@@ -2431,8 +2433,8 @@ StationTable:
     ''' title.
     ''' </summary>
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
-        If inz = 1 Then
-            inz = 0
+        If storeMode = 1 Then
+            storeMode = 0
             PictureBox3.Visible = 0
         End If
         Me.WindowState = FormWindowState.Minimized
@@ -2445,7 +2447,7 @@ StationTable:
         ' never runs.
         Using writer As New System.IO.StreamWriter("wrscon.txt")
             For I = 1 To 11
-                writer.WriteLine(medex(I))
+                writer.WriteLine(presets(I))
             Next I
             writer.WriteLine(acstat)
             writer.WriteLine(Me.AxWindowsMediaPlayer1.settings.volume)      ' volume
@@ -2459,7 +2461,7 @@ StationTable:
     Private Sub Form1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         Using writer As New System.IO.StreamWriter("wrscon.txt")             'przy zamykaniu
             For I = 1 To 11
-                writer.WriteLine(medex(I))
+                writer.WriteLine(presets(I))
             Next I
             writer.WriteLine(acstat)
             writer.WriteLine(Me.AxWindowsMediaPlayer1.settings.volume)      ' volume
@@ -2475,28 +2477,28 @@ StationTable:
         Label2.Text = TimeOfDay + "  " + DateString                    ' wyswietla czas  drugiej lini
         ' Shows the window before moving it, so the first tick after a station change starts at
         ' character 1.
-        Label1.Text = Mid(namstat(acstat), posun, disk)                     ' LICZBA POKAZYWANYCH LITER W PIERWSZEJ  LINII
+        Label1.Text = Mid(namstat(acstat), scrollStart, scrollWidth)        ' LICZBA POKAZYWANYCH LITER W PIERWSZEJ  LINII
         ' While minimized, the title carries the scrolling text, so it also scrolls on the
         ' taskbar.
         If Me.WindowState = FormWindowState.Minimized Then Me.Text = Label1.Text   ' formatowanie nazwy okna
         If Me.WindowState <> FormWindowState.Minimized Then Me.Text = namap   ' formatowanie nazwy okna
         ' One character per tick.
-        posun = posun + 1
+        scrollStart = scrollStart + 1
         ' Fires once the next window would run past the end of the text. namstat(acstat) is one
         ' copy of length L repeated and closed with " -- ". That makes the whole string periodic
         ' with period L, so any position can be swapped for one a whole number of copies earlier.
-        If posun + disk > Len(namstat(acstat)) Then
-            ' fl is the number of whole copies that fit inside the 22-character window. It is 0
-            ' whenever one copy is longer than 22 characters.
-            Dim fl As Integer = Int(disk / lennam(acstat))
+        If scrollStart + scrollWidth > Len(namstat(acstat)) Then
+            ' The number of whole copies that fit inside the 22-character window. It is 0 whenever
+            ' one copy is longer than 22 characters.
+            Dim wholeCopies As Integer = Int(scrollWidth / lennam(acstat))
             ' The new position holds the same text as the one it replaces, so the scroll looks
             ' continuous. For example, " -- WGN 720 AM - Illinois" has L = 25 and a total length
-            ' of 129. The jump fires when posun reaches 108 and gives 0*25 + 25 - 22 + 5 = 8, and
-            ' position 8 shows the same 22 characters as position 108. For a short copy such as "
-            ' -- KSKA - Alaska" (L = 17, total 106), fl = 1, the jump fires at 85 and the target
-            ' is 17, which matches 85. This depends on lennam(acstat) being the length of exactly
-            ' one copy.
-            posun = fl * lennam(acstat) + lennam(acstat) - disk + 5
+            ' of 129. The jump fires when scrollStart reaches 108 and gives 0*25 + 25 - 22 + 5 = 8,
+            ' and position 8 shows the same 22 characters as position 108. For a short copy such as
+            ' " -- KSKA - Alaska" (L = 17, total 106), wholeCopies = 1, the jump fires at 85 and the
+            ' target is 17, which matches 85. This depends on lennam(acstat) being the length of
+            ' exactly one copy.
+            scrollStart = wholeCopies * lennam(acstat) + lennam(acstat) - scrollWidth + 5
         End If
     End Sub
 End Class
